@@ -555,5 +555,123 @@ Partial Friend Class frmMain
     End Sub
 #End Region
 
+    ''';--------------------------------------------------------------------------------------
+    '''<summary>パラメータ設定シーケンス固有の手順 (アトリビュート書込みの前に 6 つ、後に 2 つ)。
+    ''' ポートの開閉のほかは「コマンド,値」としてドライブへ送る</summary>
+    ''';--------------------------------------------------------------------------------------
+    Private ReadOnly strParaInitCmd() As String = {
+        "PortOpen",                     '// 通信ポートを開く
+        "HardStop,1",                   '// ハードストップで動作を止める
+        "ControlMode,0",                '// 制御モード 0 でサーボOFF
+        "ClearAlarm,1",                 '// アラームクリア
+        "ClearPError,1",                '// 偏差クリア
+        "InitializeAllParameters,1",    '// 全パラメータの初期化
+        "SaveAllParameters,1",          '// 全パラメータの保存
+        "PortClose"}                    '// 通信ポートを閉じる
+    Private Const bytParaInitPreCnt As Byte = 6
+
+    ''';--------------------------------------------------------------------------------------
+    '''<summary>パラメータファイル (CSV) を読み込み、グローバル配列に格納する</summary>
+    '''<param name="strFile">パラメータファイルのパス</param>
+    '''<returns>読み込めたとき True</returns>
+    ''';--------------------------------------------------------------------------------------
+    Friend Function ReadParaFile(ByVal strFile As String) As Boolean
+        Dim lstLine As New System.Collections.Generic.List(Of String())
+        Dim i As Integer
+        Dim j As Integer
+
+        Try
+            Using objParser As New TextFieldParser(strFile)
+                objParser.SetDelimiters(",")
+                Do Until objParser.EndOfData
+                    lstLine.Add(objParser.ReadFields())
+                Loop
+            End Using
+            '// 1～4 行目は形式と品番のため、それより短いファイルは扱えない
+            If lstLine.Count < 4 Then Return False
+
+            '// (行, 機種) とも 1 から、1 列目は行ごとのアトリビュート ID
+            gArryDataPara = CType(Array.CreateInstance(GetType(Object), New Integer() {lstLine.Count, lstLine(0).Length - 1}, New Integer() {1, 1}), Object(,))
+            ReDim gArryAttID(lstLine.Count)
+            ReDim gArryDataProc(lstLine.Count)
+            For i = 1 To lstLine.Count
+                gArryAttID(i) = lstLine(i - 1)(0)
+                For j = 1 To gArryDataPara.GetLength(1)
+                    gArryDataPara(i, j) = lstLine(i - 1)(j)
+                Next
+            Next
+        Catch ex As Exception
+            Return False
+        End Try
+        Return True
+    End Function
+
+    ''';--------------------------------------------------------------------------------------
+    '''<summary>パラメータファイルの参照ボタン押下時の処理</summary>
+    ''';--------------------------------------------------------------------------------------
+    Private Sub btnParaFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnParaFile.Click
+        If ParaOpenDlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            txtParaFile.Text = ParaOpenDlg.FileName
+        End If
+    End Sub
+
+    ''';--------------------------------------------------------------------------------------
+    '''<summary>Set && Save All Parameters ボタン押下時の処理</summary>
+    ''';--------------------------------------------------------------------------------------
+    Private Sub _Command9_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Command9_4.Click
+        If ReadParaFile(txtParaFile.Text) = False Then
+            MsgBox("パラメータファイルを読み込めません。" & vbCrLf _
+                   & "環境設定のパラメータファイルを確認してください。", _
+                   MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+
+        '// 形式情報入力 (機種の選択)
+        Using objNameDlg As New FormNameDlg
+            If objNameDlg.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        End Using
+        gstrDriverName = "TA" & gArryDataProc(4) & gArryDataProc(1)
+        gstrSelectMotorType = gArryDataProc(2)
+
+        '// パラメータ設定の進行表示 (ロード時に進行度を初期化する)
+        gobjDlgSetParaMsg = New DlgSetParaMsg
+        gobjDlgSetParaMsg.Show()
+        Timer2.Enabled = True
+    End Sub
+
+    ''';--------------------------------------------------------------------------------------
+    '''<summary>パラメータ設定シーケンス: 1 回に 1 手順を行い、進行度を 1 つ進める</summary>
+    ''';--------------------------------------------------------------------------------------
+    Private Sub Timer2_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        Dim strCmd As String = Nothing
+
+        If gshtProgessCnt < bytParaInitPreCnt Then
+            strCmd = strParaInitCmd(gshtProgessCnt)
+        ElseIf gshtArrIDCount <= UBound(gArryAttID) Then
+            '// アトリビュート ID のある行だけ、選択した機種の値を書き込む
+            If gArryAttID(gshtArrIDCount) <> "" Then
+                MSComm1.Output = _LblNetData_0.Text & "," & gArryAttID(gshtArrIDCount) & "," & gArryDataProc(gshtArrIDCount)
+            End If
+            gshtArrIDCount += 1
+        Else
+            strCmd = strParaInitCmd(gshtProgessCnt - (UBound(gArryAttID) - 1))
+        End If
+
+        Select Case strCmd
+            Case Nothing                '// アトリビュートの手順は送信済み
+            Case "PortOpen"
+                MSComm1.PortOpen = True
+            Case "PortClose"
+                MSComm1.PortOpen = False
+            Case Else
+                MSComm1.Output = _LblNetData_0.Text & "," & strCmd
+        End Select
+
+        gshtProgessCnt += 1
+        If gshtProgessCnt >= UBound(gArryAttID) - 1 + strParaInitCmd.Length Then
+            Timer2.Enabled = False
+        End If
+    End Sub
+
 
 End Class

@@ -1,4 +1,5 @@
 Imports System.Windows.Forms
+Imports MasterOfSVnet2
 Imports Xunit
 
 Public Class frmMainTest
@@ -14,13 +15,84 @@ Public Class frmMainTest
 
     <Fact>
     Public Sub StartCreatesMainWindowWithItsTabs()
-        Dim frm As MasterOfSVnet2.frmMain = CType(New StartApp().CreateMainForm(), MasterOfSVnet2.frmMain)
+        Dim frm As frmMain = CType(New StartApp().CreateMainForm(), frmMain)
 
         Assert.Equal("Master of SV-NET2", frm.Text)
         Assert.Equal({"Basic Operation", "Program Operation", "Parameters", "Inspection",
                       "パラメータ一括", "アラーム情報", "環境設定", "ヘルプ"},
                      frm.SSTab1.TabPages.Cast(Of TabPage).Select(Function(p) p.Text).ToArray())
         frm.Dispose()
+    End Sub
+
+    '// Set && Save All Parameters を押し、開いた形式情報入力で dlgAction を行う
+    Private Function ClickSetAndSave(ByVal strFile As String, ByVal dlgAction As Action(Of FormNameDlg), ByVal messages As List(Of String)) As String()
+        Dim frm As New frmMain
+        Dim objOut As New IO.StringWriter
+        Dim objStdOut As IO.TextWriter = Console.Out
+        frm.Show()
+        frm.txtParaFile.Text = strFile
+        Console.SetOut(objOut)
+        Try
+            Using tmrMsg As Timer = CloseMessageBox(messages),
+                  tmrDlg As Timer = WhenShown(Function(f) TypeOf f Is FormNameDlg, Sub(f) dlgAction(CType(f, FormNameDlg)))
+                frm._Command9_4.PerformClick()
+                '// パラメータ設定の進行表示が終わるまで待つ
+                Dim dtmLimit As Date = Now.AddSeconds(30)
+                Do While gobjDlgSetParaMsg IsNot Nothing AndAlso Not gobjDlgSetParaMsg.btnInitOK.Enabled AndAlso Now < dtmLimit
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(10)
+                Loop
+            End Using
+        Finally
+            Console.SetOut(objStdOut)
+            frm.Dispose()
+        End Try
+        Return objOut.ToString().Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+    End Function
+
+    <Fact>
+    Public Sub SetAndSaveAllParametersSendsChosenModel()
+        Dim messages As New List(Of String)
+        Dim strFrames() As String = ClickSetAndSave(SampleFile,
+                                                   Sub(dlg)
+                                                       SelectModel(dlg, "8411", "0200", "4633")
+                                                       dlg.OK_Button.PerformClick()
+                                                   End Sub, messages)
+        Dim dlgMsg As DlgSetParaMsg = gobjDlgSetParaMsg
+
+        Assert.Empty(messages)
+        Assert.Equal(dlgMsg.PrBarMSG.Maximum, gshtProgessCnt)
+        Assert.Equal("ドライバのパラメータ設定が終了しました。", dlgMsg.lblParaInitMsg.Text)
+        Assert.True(dlgMsg.btnInitOK.Enabled)
+        Assert.Equal("TA8411N0200E200", dlgMsg.lblDriveType.Text)
+        Assert.Equal("TS4633N4020E200", dlgMsg.lblMotorType.Text)
+        Assert.Equal({"1,HardStop,1", "1,ControlMode,0", "1,ClearAlarm,1", "1,ClearPError,1", "1,InitializeAllParameters,1",
+                      "1,20,400", "1,21,150", "1,22,6000", "1,SaveAllParameters,1"}, strFrames)
+
+        dlgMsg.btnInitOK.PerformClick()
+        Assert.Null(gobjDlgSetParaMsg)
+    End Sub
+
+    <Fact>
+    Public Sub SetAndSaveStopsOnUnreadableFileOrCancel()
+        Dim messages As New List(Of String)
+        Dim blnDlgShown As Boolean
+
+        '// 読めないファイル (無いファイル、形式と品番の 4 行に満たないファイル): メッセージだけで形式情報入力は開かない
+        Dim strShortFile As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllLines(strShortFile, IO.File.ReadAllLines(SampleFile).Take(3))
+        For Each strFile As String In {IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "none.csv"), strShortFile}
+            Assert.Empty(ClickSetAndSave(strFile, Sub(dlg) blnDlgShown = True, messages))
+        Next
+        IO.File.Delete(strShortFile)
+        Assert.False(blnDlgShown)
+        Assert.Equal(2, messages.Count)
+        Assert.All(messages, Sub(m) Assert.StartsWith("パラメータファイルを読み込めません。", m))
+
+        '// キャンセル: パラメータ設定は始まらない
+        Assert.Empty(ClickSetAndSave(SampleFile, Sub(dlg) dlg.Cancel_Button.PerformClick(), messages))
+        Assert.Null(gobjDlgSetParaMsg)
+        Assert.Equal(2, messages.Count)
     End Sub
 
 End Class
