@@ -569,6 +569,8 @@ Partial Friend Class frmMain
         "SaveAllParameters,1",          '// 全パラメータの保存
         "PortClose"}                    '// 通信ポートを閉じる
     Private Const bytParaInitPreCnt As Byte = 6
+    '// 形式情報入力の選択 (gint～) が属するパラメータファイル
+    Private strParaFileSelected As String
 
     ''';--------------------------------------------------------------------------------------
     '''<summary>パラメータファイル (CSV) を読み込み、グローバル配列に格納する</summary>
@@ -624,6 +626,16 @@ Partial Friend Class frmMain
                    & "環境設定のパラメータファイルを確認してください。", _
                    MsgBoxStyle.Exclamation)
             Exit Sub
+        End If
+        '// 別のファイルでは前の選択のインデックスが使えないため、各リストの先頭から選ぶ
+        If txtParaFile.Text <> strParaFileSelected Then
+            strParaFileSelected = txtParaFile.Text
+            gintProductNmae = 0
+            gintDriveNType = 0
+            gintDriveEType = 0
+            gintMotorName = 0
+            gintMotorNType = 0
+            gintMotorEType = 0
         End If
 
         '// 形式情報入力 (機種の選択)
