@@ -22,7 +22,7 @@ Public Class FormNameDlg
         Me.Text = "形式情報入力" & " - " & My.Application.Info.Title
 
         'パラメータファイル格納配列のカラム項目の数を取得
-        For i = 1 To gArryDataPara.GetLength(1)
+        For i = 1 To gArryDataPara.GetLength(1) - 1
 
             'ドライブ機種
             strTmp = gArryDataPara(4, i).ToString()
@@ -88,18 +88,18 @@ Public Class FormNameDlg
 
         strMotorType = "TS" & cmbMotorName.Text & "N" & cmbMotorNType.Text & "E" & cmbMotorEType.Text
 
-        For intParaRow = 1 To gArryDataPara.GetLength(1)
+        For intParaRow = 1 To gArryDataPara.GetLength(1) - 1
             If cmbDriveName.Text = gArryDataPara(4, intParaRow).ToString() _
             And strDriveType = gArryDataPara(1, intParaRow).ToString() _
             And strMotorType = gArryDataPara(2, intParaRow).ToString() Then
-                For intTmp = 1 To gArryDataPara.GetLength(0)
+                For intTmp = 1 To gArryDataPara.GetLength(0) - 1
                     Try
-                        ' Columns 1 and 2 hold type codes, so CInt fails there and the text is
-                        ' kept; a failed conversion in any later column aborts the whole
-                        ' selection.
+                        ' Columns 1 and 2 hold type codes and column 4 the drive name, so CInt
+                        ' may fail there and the text is kept; a failed conversion in any other
+                        ' column aborts the whole selection.
                         gArryDataProc(intTmp) = CInt(gArryDataPara(intTmp, intParaRow))
                     Catch ex As Exception
-                        If intTmp > 2 Then
+                        If intTmp > 2 And intTmp <> 4 Then
                             MsgBox("パラメータファイルの内容が不正です。" & vbCrLf _
                                     & "パラメータファイルの内容を確認してください。", _
                                     MsgBoxStyle.Exclamation)

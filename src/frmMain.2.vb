@@ -593,12 +593,12 @@ Partial Friend Class frmMain
             If lstLine.Count < 4 Then Return False
 
             '// (行, 機種) とも 1 から、1 列目は行ごとのアトリビュート ID
-            gArryDataPara = CType(Array.CreateInstance(GetType(Object), New Integer() {lstLine.Count, lstLine(0).Length - 1}, New Integer() {1, 1}), Object(,))
+            ReDim gArryDataPara(lstLine.Count, lstLine(0).Length - 1)
             ReDim gArryAttID(lstLine.Count)
             ReDim gArryDataProc(lstLine.Count)
             For i = 1 To lstLine.Count
                 gArryAttID(i) = lstLine(i - 1)(0)
-                For j = 1 To gArryDataPara.GetLength(1)
+                For j = 1 To gArryDataPara.GetLength(1) - 1
                     gArryDataPara(i, j) = lstLine(i - 1)(j)
                 Next
             Next

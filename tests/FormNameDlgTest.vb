@@ -40,6 +40,14 @@ Public Class FormNameDlgTest
         Assert.Equal(New Object() {"N0100E200", "TS4633N4020E200", 1, 8410, 350, 120, 5000}, gArryDataProc.Skip(1).ToArray())
         Assert.Equal(1, gintMotorName)
         dlg.Dispose()
+
+        '// 文字を含むドライブ機種もその名前のまま選べる
+        Dim strFile As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(strFile, IO.File.ReadAllText(SampleFile).Replace(",8410,8410,", ",8410,8410A,"))
+        RunDialog(strFile, "8410A", "0100", "4633", messages).Dispose()
+        IO.File.Delete(strFile)
+        Assert.Empty(messages)
+        Assert.Equal("8410A", gArryDataProc(4))
     End Sub
 
     <Theory>

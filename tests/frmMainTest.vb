@@ -33,7 +33,12 @@ Public Class frmMainTest
         Console.SetOut(objOut)
         Try
             Using tmrMsg As Timer = CloseMessageBox(messages),
-                  tmrDlg As Timer = WhenShown(Function(f) TypeOf f Is FormNameDlg, Sub(f) dlgAction(CType(f, FormNameDlg)))
+                  tmrDlg As Timer = WhenShown(Function(f) TypeOf f Is FormNameDlg,
+                                              Sub(f)
+                                                  dlgAction(CType(f, FormNameDlg))
+                                                  '// 開いたままなら閉じる (テストを止めない)
+                                                  If f.DialogResult = DialogResult.None Then CType(f, FormNameDlg).Cancel_Button.PerformClick()
+                                              End Sub)
                 frm._Command9_4.PerformClick()
                 '// パラメータ設定の進行表示が終わるまで待つ
                 Dim dtmLimit As Date = Now.AddSeconds(30)
