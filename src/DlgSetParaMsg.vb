@@ -38,7 +38,7 @@ Public Class DlgSetParaMsg
         btnInitOK.Enabled = False
 
         '// 初期化
-        gshtProgessCnt = 0
+        gshtProgressCnt = 0
         ' Matches the reset counter, so the first redraw waits until the counter leaves zero.
         intRefreshCheck = 0
         gshtArrIDCount = 2
@@ -75,14 +75,14 @@ Public Class DlgSetParaMsg
     Private Sub TimerProgBar_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimerProgBar.Tick
 
         '20110726 変数を追加　そして一つの条件分岐を入れ子にする 
-        If gshtProgessCnt < PrBarMSG.Maximum Then
+        If gshtProgressCnt < PrBarMSG.Maximum Then
             ' Redraw only when the counter has moved since the last tick, so an unchanged counter
             ' costs no repaint every 100 ms.
-            If intRefreshCheck <> gshtProgessCnt Then
+            If intRefreshCheck <> gshtProgressCnt Then
                 PrBarMSG.Refresh()
-                PrBarMSG.Value = gshtProgessCnt
+                PrBarMSG.Value = gshtProgressCnt
                 PrBarMSG.PerformStep()
-                intRefreshCheck = gshtProgessCnt
+                intRefreshCheck = gshtProgressCnt
             End If
         Else
             lblParaInitMsg.Text = "ドライバのパラメータ設定が終了しました。"    '// パラメータ設定終了メッセージ

@@ -60,7 +60,7 @@ Public Class FormNameDlg
 
         ' The lists are sorted, so these saved indices point into the sorted order and must stay
         ' below each list's item count.
-        cmbDriveName.SelectedIndex = gintProductNmae
+        cmbDriveName.SelectedIndex = gintProductName
         cmbDriveNType.SelectedIndex = gintDriveNType
         cmbDriveEType.SelectedIndex = gintDriveEType
         cmbMotorName.SelectedIndex = gintMotorName
@@ -120,7 +120,7 @@ Public Class FormNameDlg
         ' Item 1 is filled for any matched row and cleared above, so Nothing here means no row
         ' matched.
         If IsNothing(gArryDataProc(1)) = False Then
-            gintProductNmae = cmbDriveName.SelectedIndex
+            gintProductName = cmbDriveName.SelectedIndex
             gintDriveNType = cmbDriveNType.SelectedIndex
             gintDriveEType = cmbDriveEType.SelectedIndex
             gintMotorName = cmbMotorName.SelectedIndex

@@ -630,7 +630,7 @@ Partial Friend Class frmMain
         '// 別のファイルでは前の選択のインデックスが使えないため、各リストの先頭から選ぶ
         If txtParaFile.Text <> strParaFileSelected Then
             strParaFileSelected = txtParaFile.Text
-            gintProductNmae = 0
+            gintProductName = 0
             gintDriveNType = 0
             gintDriveEType = 0
             gintMotorName = 0
@@ -657,8 +657,8 @@ Partial Friend Class frmMain
     Private Sub Timer2_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Dim strCmd As String = Nothing
 
-        If gshtProgessCnt < bytParaInitPreCnt Then
-            strCmd = strParaInitCmd(gshtProgessCnt)
+        If gshtProgressCnt < bytParaInitPreCnt Then
+            strCmd = strParaInitCmd(gshtProgressCnt)
         ElseIf gshtArrIDCount <= UBound(gArryAttID) Then
             '// アトリビュート ID のある行だけ、選択した機種の値を書き込む
             If gArryAttID(gshtArrIDCount) <> "" Then
@@ -666,7 +666,7 @@ Partial Friend Class frmMain
             End If
             gshtArrIDCount += 1
         Else
-            strCmd = strParaInitCmd(gshtProgessCnt - (UBound(gArryAttID) - 1))
+            strCmd = strParaInitCmd(gshtProgressCnt - (UBound(gArryAttID) - 1))
         End If
 
         Select Case strCmd
@@ -679,8 +679,8 @@ Partial Friend Class frmMain
                 MSComm1.Output = _LblNetData_0.Text & "," & strCmd
         End Select
 
-        gshtProgessCnt += 1
-        If gshtProgessCnt >= UBound(gArryAttID) - 1 + strParaInitCmd.Length Then
+        gshtProgressCnt += 1
+        If gshtProgressCnt >= UBound(gArryAttID) - 1 + strParaInitCmd.Length Then
             Timer2.Enabled = False
         End If
     End Sub

@@ -12,7 +12,7 @@ Module modGlobal
     Public gArryAttID() As String
 
     '// 形式情報入力で選択した各リストのインデックス
-    Public gintProductNmae As Integer
+    Public gintProductName As Integer
     Public gintDriveNType As Integer
     Public gintDriveEType As Integer
     Public gintMotorName As Integer
@@ -20,7 +20,7 @@ Module modGlobal
     Public gintMotorEType As Integer
 
     '// パラメータ設定の進行度と設定中のアトリビュート ID の位置
-    Public gshtProgessCnt As Short
+    Public gshtProgressCnt As Short
     Public gshtArrIDCount As Short
 
     '// パラメータ設定ダイアログ

@@ -65,7 +65,7 @@ Public Class frmMainTest
         Dim dlgMsg As DlgSetParaMsg = gobjDlgSetParaMsg
 
         Assert.Empty(messages)
-        Assert.Equal(dlgMsg.PrBarMSG.Maximum, gshtProgessCnt)
+        Assert.Equal(dlgMsg.PrBarMSG.Maximum, gshtProgressCnt)
         Assert.Equal("ドライバのパラメータ設定が終了しました。", dlgMsg.lblParaInitMsg.Text)
         Assert.True(dlgMsg.btnInitOK.Enabled)
         Assert.Equal("TA8411N0200E200", dlgMsg.lblDriveType.Text)
