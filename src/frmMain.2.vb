@@ -3,7 +3,7 @@ Imports Microsoft.VisualBasic.FileIO
 Partial Friend Class frmMain
     Inherits System.Windows.Forms.Form
 
-#Region "Inirialize Form"
+#Region "Initialize Form"
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart6()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMain))
